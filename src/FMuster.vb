@@ -1,0 +1,3 @@
+Public Class FMuster
+
+End Class
