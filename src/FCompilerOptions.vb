@@ -1,0 +1,4 @@
+Public Class FCompilerOptions
+    Inherits FMuster
+    Public intProcessor As Integer
+End Class
