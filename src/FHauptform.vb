@@ -6,7 +6,6 @@ Public Class FHauptform
     End Sub
 
     Private Sub FHauptform_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
-        Me.Text = Application.ProductName
         If FLizenz.Demomode() Then FLizenz.ShowDialog(Me)
     End Sub
 End Class
