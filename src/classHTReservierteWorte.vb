@@ -254,6 +254,16 @@ Public Class classHTReservierteWorte
 	        New cEintrag("prozess14_running", ADLexerToken.alteReserviertesWort, ohneTiCo()), _
 	        New cEintrag("prozess15_running", ADLexerToken.alteReserviertesWort, ohneTiCo()), _
 	        New cEintrag("prozessor", ADLexerToken.alteReserviertesWort, eProzessorTyp.Transputer_mit_Float Or eProzessorTyp.Transputer_ohne_Float Or eProzessorTyp.T9 Or eProzessorTyp.T10 Or eProzessorTyp.T11 Or eProzessorTyp.T12 Or eProzessorTyp.TiCo Or eProzessorTyp.T121), _
+	        New cEintrag("process1_running", ADLexerToken.alteReserviertesWort, eProzessorTyp.Transputer_mit_Float Or eProzessorTyp.Transputer_ohne_Float Or eProzessorTyp.T9 Or eProzessorTyp.T10 Or eProzessorTyp.T11 Or eProzessorTyp.T12 Or eProzessorTyp.TiCo Or eProzessorTyp.T121), _
+	        New cEintrag("process2_running", ADLexerToken.alteReserviertesWort, eProzessorTyp.Transputer_mit_Float Or eProzessorTyp.Transputer_ohne_Float Or eProzessorTyp.T9 Or eProzessorTyp.T10 Or eProzessorTyp.T11 Or eProzessorTyp.T12 Or eProzessorTyp.TiCo Or eProzessorTyp.T121), _
+	        New cEintrag("process3_running", ADLexerToken.alteReserviertesWort, eProzessorTyp.Transputer_mit_Float Or eProzessorTyp.Transputer_ohne_Float Or eProzessorTyp.T9 Or eProzessorTyp.T10 Or eProzessorTyp.T11 Or eProzessorTyp.T12 Or eProzessorTyp.TiCo Or eProzessorTyp.T121), _
+	        New cEintrag("process4_running", ADLexerToken.alteReserviertesWort, eProzessorTyp.Transputer_mit_Float Or eProzessorTyp.Transputer_ohne_Float Or eProzessorTyp.T9 Or eProzessorTyp.T10 Or eProzessorTyp.T11 Or eProzessorTyp.T12 Or eProzessorTyp.TiCo Or eProzessorTyp.T121), _
+	        New cEintrag("process5_running", ADLexerToken.alteReserviertesWort, ohneTiCo()), _
+	        New cEintrag("process6_running", ADLexerToken.alteReserviertesWort, ohneTiCo()), _
+	        New cEintrag("process7_running", ADLexerToken.alteReserviertesWort, ohneTiCo()), _
+	        New cEintrag("process8_running", ADLexerToken.alteReserviertesWort, ohneTiCo()), _
+	        New cEintrag("process9_running", ADLexerToken.alteReserviertesWort, ohneTiCo()), _
+	        New cEintrag("process10_running", ADLexerToken.alteReserviertesWort, ohneTiCo()), _
 	        New cEintrag("process11_running", ADLexerToken.alteReserviertesWort, ohneTiCo()), _
 	        New cEintrag("process12_running", ADLexerToken.alteReserviertesWort, ohneTiCo()), _
 	        New cEintrag("process13_running", ADLexerToken.alteReserviertesWort, ohneTiCo()), _

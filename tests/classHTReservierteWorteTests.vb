@@ -13,9 +13,9 @@ Public Class classHTReservierteWorteTests
 
     <Fact>
     Public Sub Jedes_Ziel_hat_seine_Worte()
-        Assert.Equal(ADLexerToken.If, Pruefen(eProzessorTyp.TiCo, {"If", "SRAM_Extern"}, {"begin_c", "precalc", "fpar_1"})("If"))
+        Assert.Equal(ADLexerToken.If, Pruefen(eProzessorTyp.TiCo, {"If", "SRAM_Extern", "process1_running"}, {"begin_c", "precalc", "fpar_1", "process5_running"})("If"))
         Assert.Equal(ADLexerToken.inline, Pruefen(eProzessorTyp.T12, {"begin_c", "DM_Local"}, {})("begin_c"))
-        Pruefen(eProzessorTyp.T11, {"EM_Local", "GET_ARRAY_NO"}, {"begin_c"})
+        Pruefen(eProzessorTyp.T11, {"EM_Local", "GET_ARRAY_NO", "process10_running"}, {"begin_c"})
         Pruefen(eProzessorTyp.Transputer_mit_Float, {"linkin"}, {"peek_offset_int"})
     End Sub
 
