@@ -506,7 +506,7 @@ Public Class FLizenz
         TBLizens.Text = ""
     End Sub
 
-    Private Sub FCompilerOptions_HelpRequested(ByVal sender As Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles Me.HelpRequested
+    Private Sub FLizenz_HelpRequested(ByVal sender As Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles Me.HelpRequested
         FHauptform.FensterHilfe_Aufrufen(131219)
     End Sub
     Private Sub FLizenz_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
